@@ -1,0 +1,7 @@
+Module Program
+
+    Sub Main()
+        My.Forms.Settings.ShowDialog()
+    End Sub
+
+End Module
