@@ -6,7 +6,7 @@ Public Class SettingsTests
         Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\JALTARA\DA", False)
     End Sub
 
-    ' Opens the form as the program does, so that its Load runs.
+    ' Opens the form so that its Load runs, as ShowDialog does in the program.
     Private Shared Function Open(ByVal Stored As String) As Settings
         If Stored IsNot Nothing Then Registry.SetValue(Key, "DefaultBrowser", Stored)
         Dim Form As New Settings()
